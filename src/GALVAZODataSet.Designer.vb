@@ -742,3 +742,56 @@ Public Class GALVAZODataSet
         End Property
     End Class
 End Class
+
+Namespace GALVAZODataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class personTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.Npgsql.NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Dim connection As Global.Npgsql.NpgsqlConnection = New Global.Npgsql.NpgsqlConnection(Global.RowEditingTemplateprob.My.MySettings.Default.GALVAZOConnectionString)
+                    Me._adapter = New Global.Npgsql.NpgsqlDataAdapter("SELECT id, name, fathername, address, marks, rollno, qualification FROM person", connection)
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As GALVAZODataSet.personDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+End Namespace
