@@ -13,23 +13,111 @@ Namespace Infragistics.Win.UltraWinGrid
         Dotted
     End Enum
 
+    ' Mono's DataGridView loses or doubles the rows that a user adds to a bound list, so the grid holds its rows
+    ' itself (unbound) and writes each edit, new row and deletion into the list's items.
     Public Class UltraGrid
         Inherits DataGridView
 
+        Private items As IBindingList
+        Private busy As Boolean
+
         Public ReadOnly Property DisplayLayout As New UltraGridLayout()
         Public Property UseOsThemes As DefaultableBoolean
+        Public Shadows Property DataSource As Object
 
-        Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
-            MyBase.OnDataBindingComplete(e)
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            Dim source As BindingSource = TryCast(Me.DataSource, BindingSource)
+            Me.items = CType(If(source IsNot Nothing, source.List, Me.DataSource), IBindingList)
+            AddHandler Me.items.ListChanged, AddressOf Me.Items_ListChanged
+            Me.ApplyLayout()
+            Me.ShowItems()
+        End Sub
+
+        Private Sub Items_ListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            If Not Me.busy Then Me.ShowItems()
+        End Sub
+
+        Private Sub ShowItems()
+            Me.busy = True
+            Me.Rows.Clear()
+            If Me.Columns.Count = 0 Then
+                For Each descriptor As PropertyDescriptor In CType(Me.items, ITypedList).GetItemProperties(Nothing)
+                    Me.Columns(Me.Columns.Add(descriptor.Name, descriptor.Name)).ReadOnly = descriptor.IsReadOnly
+                Next
+                For Each band As UltraGridBand In Me.DisplayLayout.BandsSerializer
+                    For Each column As UltraGridColumn In band.Columns
+                        If Me.Columns.Contains(column.Key) Then Me.Columns(column.Key).DisplayIndex = column.Header.VisiblePosition
+                    Next
+                Next
+            End If
+            For Each item As DataRowView In Me.items
+                Me.Rows(Me.Rows.Add(item.Row.ItemArray)).Tag = item
+            Next
+            Me.busy = False
+        End Sub
+
+        ' An edited cell goes into its item; a value that the item refuses is dropped, and the cell shows what it had.
+        Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellValueChanged(e)
+            Dim item As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(Me.Rows(e.RowIndex).Tag, DataRowView))
+            If Me.busy OrElse item Is Nothing Then Return
+            Me.busy = True
+            Dim cell As DataGridViewCell = Me.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            Try
+                item.Row(cell.OwningColumn.Name) = cell.Value
+            Catch ex As Exception
+                cell.Value = item.Row(cell.OwningColumn.Name)
+            End Try
+            Me.busy = False
+        End Sub
+
+        ' A row the user added goes into the list when the user leaves it; while the list refuses it, it waits as typed.
+        Protected Overrides Sub OnRowLeave(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnRowLeave(e)
+            Dim row As DataGridViewRow = Me.Rows(e.RowIndex)
+            If Me.busy OrElse row.IsNewRow OrElse row.Tag IsNot Nothing Then Return
+            Me.busy = True
+            Dim item As DataRowView = CType(Me.items.AddNew(), DataRowView)
+            Try
+                For Each cell As DataGridViewCell In row.Cells
+                    If Not cell.OwningColumn.ReadOnly Then item(cell.OwningColumn.Name) = cell.Value
+                Next
+                item.EndEdit()
+                row.Tag = item
+                row.SetValues(item.Row.ItemArray)
+            Catch ex As Exception
+                item.CancelEdit()
+            End Try
+            Me.busy = False
+        End Sub
+
+        ' A row the user deleted takes its item out of the list.
+        Protected Overrides Sub OnRowsRemoved(ByVal e As DataGridViewRowsRemovedEventArgs)
+            MyBase.OnRowsRemoved(e)
+            If Me.busy Then Return
+            Me.busy = True
+            Dim kept As List(Of Object) = Me.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Tag).ToList()
+            For Each item As DataRowView In Me.items.Cast(Of DataRowView)().Where(Function(shown) Not kept.Contains(shown)).ToList()
+                item.Delete()
+            Next
+            Me.busy = False
+        End Sub
+
+        ' A double-click on a row opens the band's row edit template for it.
+        Protected Overrides Sub OnCellDoubleClick(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellDoubleClick(e)
+            Dim item As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(Me.Rows(e.RowIndex).Tag, DataRowView))
+            If item Is Nothing OrElse Me.DisplayLayout.BandsSerializer.Count = 0 Then Return
+            Dim template As UltraGridRowEditTemplate = Me.DisplayLayout.BandsSerializer(0).RowEditTemplate
+            If template IsNot Nothing Then template.Open(item, Me.FindForm())
+        End Sub
+
+        Private Sub ApplyLayout()
             Dim rules As UltraGridOverride = Me.DisplayLayout.Override
             Me.AllowUserToAddRows = rules.AllowAddNew <> AllowAddNew.No
             Me.AllowUserToDeleteRows = rules.AllowDelete <> DefaultableBoolean.False
             Me.ReadOnly = rules.AllowUpdate = DefaultableBoolean.False
-            For Each band As UltraGridBand In Me.DisplayLayout.BandsSerializer
-                For Each column As UltraGridColumn In band.Columns
-                    If Me.Columns.Contains(column.Key) Then Me.Columns(column.Key).DisplayIndex = column.Header.VisiblePosition
-                Next
-            Next
             Me.EnableHeadersVisualStyles = Me.UseOsThemes <> DefaultableBoolean.False
             If Me.DisplayLayout.Appearance IsNot Nothing AndAlso Not Me.DisplayLayout.Appearance.BackColor.IsEmpty Then Me.BackgroundColor = Me.DisplayLayout.Appearance.BackColor
             Me.DefaultCellStyle.ApplyStyle(StyleOf(Me.DisplayLayout.Appearance))
@@ -54,27 +142,6 @@ Namespace Infragistics.Win.UltraWinGrid
             End With
             Return style
         End Function
-
-        ' A double-click on a row opens the band's row edit template for it.
-        Protected Overrides Sub OnCellDoubleClick(ByVal e As DataGridViewCellEventArgs)
-            MyBase.OnCellDoubleClick(e)
-            If e.RowIndex < 0 OrElse Me.Rows(e.RowIndex).IsNewRow OrElse Me.DisplayLayout.BandsSerializer.Count = 0 Then Return
-            Dim template As UltraGridRowEditTemplate = Me.DisplayLayout.BandsSerializer(0).RowEditTemplate
-            If template IsNot Nothing Then template.Open(CType(Me.Rows(e.RowIndex).DataBoundItem, DataRowView), Me.FindForm())
-        End Sub
-
-        ' Mono's grid adds a row to the list when its current cell lands on the new row while a reset of the list
-        ' is not yet shown; only a new row that stands after all the list's rows is a row the user adds.
-        Protected Overrides Sub OnUserAddedRow(ByVal e As DataGridViewRowEventArgs)
-            If e.Row.Index = Me.BindingContext(Me.DataSource, Me.DataMember).Count Then MyBase.OnUserAddedRow(e)
-        End Sub
-
-        ' A value that the row refuses is dropped, and the cell keeps what it had; no modal box.
-        Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
-            MyBase.OnDataError(False, e)
-            e.ThrowException = False
-            Me.CancelEdit()
-        End Sub
     End Class
 
     Public Class UltraGridLayout

@@ -36,7 +36,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Next
             Me.home = Me.Parent
             Me.homeLocation = Me.Location
-            Me.popup = New Form() With {.Text = Me.BandKey, .ClientSize = Me.Size, .StartPosition = FormStartPosition.CenterParent,
+            Me.popup = New PopupForm() With {.Text = Me.BandKey, .ClientSize = Me.Size, .StartPosition = FormStartPosition.CenterParent,
                 .AcceptButton = Me.DialogSettings.AcceptButton, .CancelButton = Me.DialogSettings.CancelButton}
             AddHandler Me.popup.FormClosed, AddressOf Me.Popup_FormClosed
             Me.Location = Point.Empty
@@ -51,11 +51,10 @@ Namespace Infragistics.Win.UltraWinGrid
             If saveChanges Then
                 For Each proxy As UltraGridCellProxy In Me.Controls.OfType(Of UltraGridCellProxy)()
                     Try
-                        If proxy.Text <> Convert.ToString(Me.row(proxy.ColumnKey)) Then Me.row(proxy.ColumnKey) = proxy.Text
+                        If proxy.Text <> Convert.ToString(Me.row(proxy.ColumnKey)) Then Me.row.Row(proxy.ColumnKey) = proxy.Text
                     Catch ex As Exception
                     End Try
                 Next
-                Me.row.EndEdit()
             End If
             Me.popup.Close()
         End Sub
@@ -67,6 +66,16 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Location = Me.homeLocation
             Me.home.Controls.Add(Me)
         End Sub
+
+        ' Mono validates every control of a form that closes; like Windows Forms, the pop-up validates only the active one,
+        ' so that a control the user never touched writes nothing back through its bindings.
+        Private Class PopupForm
+            Inherits Form
+
+            Public Overrides Function ValidateChildren() As Boolean
+                Return Me.Validate()
+            End Function
+        End Class
 
         Public Class ColumnDescriptorData
             ' The template finds its columns through its cell proxies' ColumnKey.
