@@ -57,19 +57,34 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.busy = False
         End Sub
 
-        ' An edited cell goes into its item; a value that the item refuses is dropped, and the cell shows what it had.
+        ' An edited cell goes into its item; a value that the item refuses is dropped.
         Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellValueChanged(e)
             Dim item As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(Me.Rows(e.RowIndex).Tag, DataRowView))
             If Me.busy OrElse item Is Nothing Then Return
             Me.busy = True
-            Dim cell As DataGridViewCell = Me.Rows(e.RowIndex).Cells(e.ColumnIndex)
             Try
-                item.Row(cell.OwningColumn.Name) = cell.Value
+                item.Row(Me.Columns(e.ColumnIndex).Name) = Me.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
             Catch ex As Exception
-                cell.Value = item.Row(cell.OwningColumn.Name)
             End Try
             Me.busy = False
+        End Sub
+
+        ' When an edit ends, the cell shows what its item holds.
+        Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
+            MyBase.OnCellEndEdit(e)
+            Dim item As DataRowView = TryCast(Me.Rows(e.RowIndex).Tag, DataRowView)
+            If item Is Nothing Then Return
+            Me.busy = True
+            Me.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = item.Row(Me.Columns(e.ColumnIndex).Name)
+            Me.busy = False
+        End Sub
+
+        ' A value that the cell cannot take is dropped without a modal box, and the cell keeps what it had.
+        Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
+            MyBase.OnDataError(False, e)
+            e.ThrowException = False
+            Me.RefreshEdit()
         End Sub
 
         ' A row the user added goes into the list when the user leaves it; while the list refuses it, it waits as typed.

@@ -67,13 +67,13 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.home.Controls.Add(Me)
         End Sub
 
-        ' Mono validates every control of a form that closes; like Windows Forms, the pop-up validates only the active one,
-        ' so that a control the user never touched writes nothing back through its bindings.
+        ' Mono validates every control of a form that closes, and so writes back through the bindings of controls
+        ' that the user never touched; the pop-up's values go into the row through Close alone.
         Private Class PopupForm
             Inherits Form
 
             Public Overrides Function ValidateChildren() As Boolean
-                Return Me.Validate()
+                Return True
             End Function
         End Class
 
