@@ -37,7 +37,7 @@ Public Class GridTests
             grid.Rows(1).Selected = True
             GetType(DataGridView).GetMethod("ProcessDeleteKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {Keys.Delete})
             Assert.Equal({"Ali", "Zain"}, From row In grid.Rows.Cast(Of DataGridViewRow)() Where Not row.IsNewRow Select row.Cells("name").Value)
-            Assert.Equal(DataRowState.Deleted, form.GALVAZODataSet.person(1).RowState)
+            Assert.Equal({"Ali", "Zain"}, From person In form.GALVAZODataSet.person Where person.RowState <> DataRowState.Deleted Select person.name)
         End Using
     End Sub
 
@@ -46,6 +46,7 @@ Public Class GridTests
         Store("Ali")
         Using form As Form1 = Loaded()
             Type(form.UltraGrid1, 0, "marks", "many")
+            Assert.Equal("60", form.UltraGrid1.CurrentCell.EditedFormattedValue)
             Type(form.UltraGrid1, 0, "name", New String("x"c, 51))
             form.UltraGrid1.CurrentCell = form.UltraGrid1.Rows(1).Cells("name")
             Assert.Equal({1, "Ali", "Ali Sr", "Lahore", 60, 1, "BSc"}, form.GALVAZODataSet.person(0).ItemArray)
