@@ -1,4 +1,3 @@
-#!/bin/bash
 # Stand-in for the GALVAZO database server: a local PostgreSQL cluster on 127.0.0.1, port 5433 (the GALVAZOConnectionString setting).
 set -e
 root="$(cd "$(dirname "$0")/.." && pwd)"
