@@ -16,4 +16,4 @@ if ! pg_isready -q -h 127.0.0.1 -p $port; then
 fi
 psql -h 127.0.0.1 -p $port -U postgres -tAc "SELECT 1 FROM pg_database WHERE datname = 'GALVAZO'" | grep -q 1 ||
     psql -h 127.0.0.1 -p $port -U postgres -qc 'CREATE DATABASE "GALVAZO"'
-psql -h 127.0.0.1 -p $port -U postgres -d GALVAZO -q -f "$root/src/GALVAZO.sql"
+PGOPTIONS=--client-min-messages=warning psql -h 127.0.0.1 -p $port -U postgres -d GALVAZO -q -f "$root/src/GALVAZO.sql"
