@@ -57,10 +57,15 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.busy = False
         End Sub
 
+        ' The item a grid row shows; Nothing for a header, the new row or a row the list has not taken yet.
+        Private Function ItemAt(ByVal rowIndex As Integer) As DataRowView
+            Return If(rowIndex < 0, Nothing, TryCast(Me.Rows(rowIndex).Tag, DataRowView))
+        End Function
+
         ' An edited cell goes into its item; a value that the item refuses is dropped.
         Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellValueChanged(e)
-            Dim item As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(Me.Rows(e.RowIndex).Tag, DataRowView))
+            Dim item As DataRowView = Me.ItemAt(e.RowIndex)
             If Me.busy OrElse item Is Nothing Then Return
             Me.busy = True
             Try
@@ -73,7 +78,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ' When an edit ends, the cell shows what its item holds.
         Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellEndEdit(e)
-            Dim item As DataRowView = TryCast(Me.Rows(e.RowIndex).Tag, DataRowView)
+            Dim item As DataRowView = Me.ItemAt(e.RowIndex)
             If item Is Nothing Then Return
             Me.busy = True
             Me.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = item.Row(Me.Columns(e.ColumnIndex).Name)
@@ -122,7 +127,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ' A double-click on a row opens the band's row edit template for it.
         Protected Overrides Sub OnCellDoubleClick(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellDoubleClick(e)
-            Dim item As DataRowView = If(e.RowIndex < 0, Nothing, TryCast(Me.Rows(e.RowIndex).Tag, DataRowView))
+            Dim item As DataRowView = Me.ItemAt(e.RowIndex)
             If item Is Nothing OrElse Me.DisplayLayout.BandsSerializer.Count = 0 Then Return
             Dim template As UltraGridRowEditTemplate = Me.DisplayLayout.BandsSerializer(0).RowEditTemplate
             If template IsNot Nothing Then template.Open(item, Me.FindForm())
