@@ -321,9 +321,8 @@ Partial Class Form1
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedItem", Me.PersonBindingSource, "qualification", True))
         Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.PersonBindingSource, "qualification", True))
-        Me.ComboBox1.DataSource = Me.PersonBindingSource
+        Me.ComboBox1.DataSource = New System.Windows.Forms.BindingSource(Me.GALVAZODataSet, "person")
         Me.ComboBox1.DisplayMember = "qualification"
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(345, 57)

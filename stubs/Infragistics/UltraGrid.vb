@@ -79,7 +79,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnCellEndEdit(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellEndEdit(e)
             Dim item As DataRowView = Me.ItemAt(e.RowIndex)
-            If item Is Nothing Then Return
+            If Me.busy OrElse item Is Nothing Then Return
             Me.busy = True
             Me.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = item.Row(Me.Columns(e.ColumnIndex).Name)
             Me.busy = False
@@ -124,12 +124,13 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.busy = False
         End Sub
 
-        ' A double-click on a row opens the band's row edit template for it.
+        ' A double-click on a row makes it the data source's current row and opens the band's row edit template for it.
         Protected Overrides Sub OnCellDoubleClick(ByVal e As DataGridViewCellEventArgs)
             MyBase.OnCellDoubleClick(e)
             Dim item As DataRowView = Me.ItemAt(e.RowIndex)
             If item Is Nothing OrElse Me.DisplayLayout.BandsSerializer.Count = 0 Then Return
             Dim template As UltraGridRowEditTemplate = Me.DisplayLayout.BandsSerializer(0).RowEditTemplate
+            Me.BindingContext(Me.DataSource).Position = Me.items.IndexOf(item)
             If template IsNot Nothing Then template.Open(item, Me.FindForm())
         End Sub
 

@@ -27,10 +27,11 @@ Namespace Infragistics.Win.UltraWinGrid
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        ' Shows the template in a pop-up over the form, its cell proxies holding the row's values.
+        ' Begins the row's edit and shows the template in a pop-up over the form, its cell proxies holding the row's values.
         Friend Sub Open(ByVal row As DataRowView, ByVal owner As Form)
             If Me.popup IsNot Nothing Then Me.Close(False)
             Me.row = row
+            row.BeginEdit()
             For Each proxy As UltraGridCellProxy In Me.Controls.OfType(Of UltraGridCellProxy)()
                 proxy.Text = Convert.ToString(row(proxy.ColumnKey))
             Next
@@ -45,7 +46,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.popup.Show(owner)
         End Sub
 
-        ' True puts the edited values into the row; a value the row refuses is not written. Both close the pop-up.
+        ' True puts the edited values and those of the template's bound controls into the row and ends its edit;
+        ' a value the row refuses is not written. Both close the pop-up.
         Public Sub Close(ByVal saveChanges As Boolean)
             If Me.popup Is Nothing Then Return
             If saveChanges Then
@@ -55,13 +57,18 @@ Namespace Infragistics.Win.UltraWinGrid
                     Catch ex As Exception
                     End Try
                 Next
+                For Each binding As Binding In Me.Controls.Cast(Of Control)().SelectMany(Function(control) control.DataBindings.Cast(Of Binding)())
+                    binding.WriteValue()
+                Next
+                Me.row.EndEdit()
             End If
             Me.popup.Close()
         End Sub
 
-        ' Closing the pop-up any way puts the template back, hidden, where the designer placed it.
+        ' Closing the pop-up any way cancels what the row's edit still holds, and puts the template back, hidden, where the designer placed it.
         Private Sub Popup_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
             Me.popup = Nothing
+            Me.row.CancelEdit()
             Me.Visible = False
             Me.Location = Me.homeLocation
             Me.home.Controls.Add(Me)
