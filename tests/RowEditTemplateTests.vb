@@ -33,14 +33,14 @@ Public Class RowEditTemplateTests
     Sub EditsThenCancel_LeaveThePersonUnchanged()
         Store("Ali", "Sara")
         Using form As Form1 = Loaded()
-            form.GALVAZODataSet.person(1).qualification = "MSc"
-            Opened(form, 0)
-            form.ugcpname.Text = "Alia"
+            form.GALVAZODataSet.person(0).qualification = "MSc"
+            Opened(form, 1)
+            form.ugcpname.Text = "Sana"
             form.ComboBox1.Focus()
-            form.ComboBox1.SelectedIndex = 1
+            form.ComboBox1.SelectedIndex = 0
             form.btnTemplateCancel.Focus()
             form.btnTemplateCancel.PerformClick()
-            Assert.Equal({1, "Ali", "Ali Sr", "Lahore", 60, 1, "BSc"}, form.GALVAZODataSet.person(0).ItemArray)
+            Assert.Equal({2, "Sara", "Sara Sr", "Lahore", 61, 2, "BSc"}, form.GALVAZODataSet.person(1).ItemArray)
             Opened(form, 0).Close()
             Assert.Equal("Ali", form.GALVAZODataSet.person(0).name)
             Assert.Same(form, form.UltraGridRowEditTemplate1.Parent)
