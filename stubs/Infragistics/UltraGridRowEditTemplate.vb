@@ -37,7 +37,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Next
             Me.home = Me.Parent
             Me.homeLocation = Me.Location
-            Me.popup = New PopupForm() With {.Text = Me.BandKey, .ClientSize = Me.Size, .StartPosition = FormStartPosition.CenterParent,
+            Me.popup = New Form() With {.Text = Me.BandKey, .ClientSize = Me.Size, .StartPosition = FormStartPosition.CenterParent,
                 .AcceptButton = Me.DialogSettings.AcceptButton, .CancelButton = Me.DialogSettings.CancelButton}
             AddHandler Me.popup.FormClosed, AddressOf Me.Popup_FormClosed
             Me.Location = Point.Empty
@@ -73,16 +73,6 @@ Namespace Infragistics.Win.UltraWinGrid
             Me.Location = Me.homeLocation
             Me.home.Controls.Add(Me)
         End Sub
-
-        ' Mono validates every control of a form that closes, and so writes back through the bindings of controls
-        ' that the user never touched; the pop-up's values go into the row through Close alone.
-        Private Class PopupForm
-            Inherits Form
-
-            Public Overrides Function ValidateChildren() As Boolean
-                Return True
-            End Function
-        End Class
 
         Public Class ColumnDescriptorData
             ' The template finds its columns through its cell proxies' ColumnKey.
